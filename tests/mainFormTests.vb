@@ -155,9 +155,7 @@ Public Class mainFormTests
         Dim eski = Process.Start("explorer")
         Try
             ' The stand-in's script runs under the name explorer once it has replaced itself.
-            Do Until Process.GetProcessesByName("explorer").Any(Function(p) p.Id = eski.Id)
-                Threading.Thread.Sleep(100)
-            Loop
+            Assert.True(Threading.SpinWait.SpinUntil(Function() Process.GetProcessesByName("explorer").Any(Function(p) p.Id = eski.Id), 10000))
             Using form = YeniForm()
                 For sira = 0 To 10
                     form.Controls(Kutular(sira)).Text = "/yeni/" & sira
