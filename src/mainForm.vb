@@ -71,9 +71,11 @@ Public Class mainForm
         Dim ayarlar As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\User Shell Folders", True)
 
         For sira As Integer = 0 To klasorler.Length - 1
-            ' A String argument is stored as REG_SZ. An empty text box is written as an empty
-            ' string.
-            ayarlar.SetValue(klasorler(sira), konumlar(sira))
+            ' A String argument is stored as REG_SZ. An empty text box is skipped, so a value that
+            ' was absent stays absent rather than pointing nowhere.
+            If konumlar(sira) <> "" Then
+                ayarlar.SetValue(klasorler(sira), konumlar(sira))
+            End If
         Next
 
         ayarlar.Close()

@@ -152,16 +152,23 @@ Public Class mainFormTests
     <Fact>
     Sub Apply_writes_every_box_and_restarts_explorer()
         Kaydet()
+        ' An absent value loads as an empty box, which Apply must not store as an empty location.
+        Using ayarlar = Registry.CurrentUser.OpenSubKey(Yol, True)
+            ayarlar.DeleteValue(Adlar(4))
+        End Using
         Dim eski = Process.Start("explorer")
         Try
             ' The stand-in's script runs under the name explorer once it has replaced itself.
             Assert.True(Threading.SpinWait.SpinUntil(Function() Process.GetProcessesByName("explorer").Any(Function(p) p.Id = eski.Id), 10000))
             Using form = YeniForm()
                 For sira = 0 To 10
-                    form.Controls(Kutular(sira)).Text = "/yeni/" & sira
+                    If sira <> 4 Then form.Controls(Kutular(sira)).Text = "/yeni/" & sira
                 Next
                 Tikla(form, "uygula")
-                Assert.Equal(Metinler(form), Okunan())
+                Dim yazilan = Okunan()
+                Assert.Null(yazilan(4))
+                yazilan(4) = ""
+                Assert.Equal(Metinler(form), yazilan)
             End Using
             Assert.True(eski.WaitForExit(5000))
             Assert.Single(Process.GetProcessesByName("explorer"))
