@@ -89,7 +89,7 @@ Partial Class mainForm
         Me.Label14 = New System.Windows.Forms.Label
         Me.Label15 = New System.Windows.Forms.Label
         Me.yardimLabel = New System.Windows.Forms.Label
-        Me.yardmBtn = New System.Windows.Forms.Button
+        Me.yardimBtn = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -688,16 +688,16 @@ Partial Class mainForm
         Me.yardimLabel.Cursor = System.Windows.Forms.Cursors.Help
         Me.yardimLabel.Name = "yardimLabel"
         '
-        'yardmBtn
+        'yardimBtn
         '
-        resources.ApplyResources(Me.yardmBtn, "yardmBtn")
-        Me.yardmBtn.Cursor = System.Windows.Forms.Cursors.Help
-        Me.yardmBtn.FlatAppearance.BorderColor = System.Drawing.SystemColors.Control
-        Me.yardmBtn.FlatAppearance.BorderSize = 0
-        Me.yardmBtn.FlatAppearance.CheckedBackColor = System.Drawing.SystemColors.Control
-        Me.yardmBtn.FlatAppearance.MouseDownBackColor = System.Drawing.SystemColors.Control
-        Me.yardmBtn.FlatAppearance.MouseOverBackColor = System.Drawing.SystemColors.Control
-        Me.yardmBtn.Name = "yardmBtn"
+        resources.ApplyResources(Me.yardimBtn, "yardimBtn")
+        Me.yardimBtn.Cursor = System.Windows.Forms.Cursors.Help
+        Me.yardimBtn.FlatAppearance.BorderColor = System.Drawing.SystemColors.Control
+        Me.yardimBtn.FlatAppearance.BorderSize = 0
+        Me.yardimBtn.FlatAppearance.CheckedBackColor = System.Drawing.SystemColors.Control
+        Me.yardimBtn.FlatAppearance.MouseDownBackColor = System.Drawing.SystemColors.Control
+        Me.yardimBtn.FlatAppearance.MouseOverBackColor = System.Drawing.SystemColors.Control
+        Me.yardimBtn.Name = "yardimBtn"
         '
         'mainForm
         '
@@ -711,7 +711,7 @@ Partial Class mainForm
         Me.Controls.Add(Me.videogrl)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.videosfr)
-        Me.Controls.Add(Me.yardmBtn)
+        Me.Controls.Add(Me.yardimBtn)
         Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.videobul)
         Me.Controls.Add(Me.aramagrl)
@@ -844,6 +844,6 @@ Partial Class mainForm
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents yardimLabel As System.Windows.Forms.Label
-    Friend WithEvents yardmBtn As System.Windows.Forms.Button
+    Friend WithEvents yardimBtn As System.Windows.Forms.Button
 
 End Class

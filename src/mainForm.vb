@@ -393,7 +393,7 @@ Public Class mainForm
         ayarlari_sifirla({"My Video"}, {profil & "\Videos"})
 
     End Sub
-    Private Sub yardımClick(sender As Object, e As EventArgs) Handles yardimLabel.Click, yardmBtn.Click
+    Private Sub yardımClick(sender As Object, e As EventArgs) Handles yardimLabel.Click, yardimBtn.Click
 
         yardimForm.Show()
 

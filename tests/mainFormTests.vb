@@ -220,7 +220,7 @@ Public Class mainFormTests
     <Fact>
     Sub Help_opens_the_help_window_with_its_text()
         Using form = YeniForm()
-            Tikla(form, "yardmBtn")
+            Tikla(form, "yardimBtn")
             Dim yardim = Application.OpenForms.OfType(Of yardimForm)().Single()
             Dim metin = New ComponentModel.ComponentResourceManager(GetType(yardimForm)).GetString("yardimRtb.Text")
             Assert.True(yardim.Visible)
