@@ -107,7 +107,7 @@ Public Class mainForm
         Return Nothing
     End Function
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub mainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ayarlari_getir()
 
