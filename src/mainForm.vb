@@ -15,9 +15,7 @@ Public Class mainForm
     ''' </summary>
     Function explorer_yenile()
 
-        Dim explorer_ = Process.GetProcessesByName("explorer")
-
-        Array.ForEach(explorer_, Sub(p As Process) p.Kill())
+        Array.ForEach(Process.GetProcessesByName("explorer"), Sub(p As Process) p.Kill())
 
         Process.Start("explorer")
 
